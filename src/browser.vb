@@ -26,6 +26,14 @@ Public Class browser
     End Sub
 
 
+    ''' <summary>
+    ''' Saves at once, because SaveMySettingsOnExit is False.
+    ''' </summary>
+    Private Sub SetNoViewReadMe()
+        My.Settings.NoViewReadMe = True
+        My.Settings.Save()
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
